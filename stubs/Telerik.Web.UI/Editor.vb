@@ -36,7 +36,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class RadEditor
-        Inherits WebControl
+        Inherits ScriptedWebControl
         Implements IPostBackDataHandler
 
         ' Nothing runs after the handler by default, so set_cancel has nothing to cancel.
@@ -70,15 +70,8 @@ function RadEditor_command(tool, handler) {
         Public Property ContentFilters As EditorFilters
         Public ReadOnly Property CssFiles As New EditorCssFileCollection()
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            Page.ClientScript.RegisterClientScriptBlock(GetType(RadEditor), "command", CommandScript, True)
+        Public Sub New()
+            MyBase.New(CommandScript)
         End Sub
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)

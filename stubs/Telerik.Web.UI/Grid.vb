@@ -30,11 +30,9 @@ Namespace Telerik.Web.UI
         Public Property EnableLinqExpressions As Boolean
         Public Property Skin As String
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
+        Public Sub New()
+            MyBase.New(HtmlTextWriterTag.Div)
+        End Sub
 
         Public Sub Rebind()
             RaiseEvent NeedDataSource(Me, New GridNeedDataSourceEventArgs())

@@ -18,7 +18,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class RadMenu
-        Inherits WebControl
+        Inherits ScriptedWebControl
         Implements IPostBackEventHandler
 
         Private Const ClickScript As String = "
@@ -45,6 +45,7 @@ function RadMenu_click(link, handler, postBack) {
 }"
 
         Public Sub New()
+            MyBase.New(ClickScript)
             CssClass = "RadMenu"
         End Sub
 
@@ -57,17 +58,6 @@ function RadMenu_click(link, handler, postBack) {
         Public Property Skin As String
         Public ReadOnly Property ExpandAnimation As New AnimationSettings()
         Public ReadOnly Property CollapseAnimation As New AnimationSettings()
-
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
-        Protected Overrides Sub OnPreRender(e As EventArgs)
-            MyBase.OnPreRender(e)
-            Page.ClientScript.RegisterClientScriptBlock(GetType(RadMenu), "click", ClickScript, True)
-        End Sub
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             RenderItems(writer, Items, "")

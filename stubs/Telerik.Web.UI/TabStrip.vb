@@ -18,7 +18,7 @@ Namespace Telerik.Web.UI
     End Class
 
     Public Class RadTabStrip
-        Inherits WebControl
+        Inherits ScriptedWebControl
         Implements IPostBackDataHandler
 
         Private Const SelectScript As String = "
@@ -33,6 +33,7 @@ function RadTabStrip_select(link, index, multiPageID) {
 }"
 
         Public Sub New()
+            MyBase.New(SelectScript)
             CssClass = "RadTabStrip"
         End Sub
 
@@ -49,15 +50,8 @@ function RadTabStrip_select(link, index, multiPageID) {
             End Get
         End Property
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
         Protected Overrides Sub OnPreRender(e As EventArgs)
             MyBase.OnPreRender(e)
-            Page.ClientScript.RegisterClientScriptBlock(GetType(RadTabStrip), "select", SelectScript, True)
             MultiPage.SelectedIndex = SelectedIndex
         End Sub
 

@@ -4,14 +4,10 @@ Public Class EditorTests
 
     <Test>
     Public Sub EachEditorOffersTheVariablesOfTheToolsFile()
-        Dim data As DataSet = Site.NewData()
-        Site.AddPolicy(data, 1, "SecurID")
-        Site.Store(data)
+        Dim page As Page = Page.OpenNew("SecurID")
         Dim tools As New Xml.XmlDocument()
         tools.Load(Path.Combine(Site.Root, "App_Data", "RadEditorToolbar_SS.xml"))
         Dim variables As String() = tools.SelectNodes("//tool[@name='Insert Variable']/item/@value").Cast(Of Xml.XmlNode)().Select(Function(v) v.Value).ToArray()
-
-        Dim page As Page = Page.Open(1)
 
         Assert.That(variables, [Is].Not.Empty)
         For Each editor As String In {"EnrollmentEmail1", "EnrollmentEmail2", "EnrollmentEmail3"}

@@ -27,10 +27,7 @@ Public Class SaveTests
 
     <Test>
     Public Sub AnEmptySubjectStoresNothingAndSaysWhichOne()
-        Dim data As DataSet = Site.NewData()
-        Site.AddPolicy(data, 1, "PIN Number")
-        Site.Store(data)
-        Dim page As Page = Page.Open(1)
+        Dim page As Page = Page.OpenNew("PIN Number")
         page.Form("EnrollmentSubject3") = " "
         page.Form("EnrollmentSubject1") = "Changed"
 
@@ -43,10 +40,7 @@ Public Class SaveTests
 
     <Test>
     Public Sub CancelShowsTheStoredValuesAgain()
-        Dim data As DataSet = Site.NewData()
-        Site.AddPolicy(data, 1, "RADIUS")
-        Site.Store(data)
-        Dim page As Page = Page.Open(1)
+        Dim page As Page = Page.OpenNew("RADIUS")
         page.Form("RADIUSServerPort") = "1645"
         page.Form("EnrollmentEmail1") = "<p>typed</p>"
 

@@ -151,6 +151,14 @@ Public Class Page
         Return New Page(policyID, Site.Get(Site.Url(policyID)))
     End Function
 
+    ' Stores policy 1 of the method, alone, and opens it.
+    Public Shared Function OpenNew(method As String) As Page
+        Dim data As DataSet = Site.NewData()
+        Site.AddPolicy(data, 1, method)
+        Site.Store(data)
+        Return Open(1)
+    End Function
+
     ' Posts the form back as __doPostBack does for a link or a menu item.
     Public Function PostBack(target As String, Optional argument As String = "") As Page
         Form("__EVENTTARGET") = target

@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds the site, then serves it on http://127.0.0.1:$PORT/ (default 8080): nginx passes every request to
 # fastcgi-mono-server4 on a loopback port (Debian's xsp4 dies at start under Mono 6.8). WEB_ROOT names the web
-# root to serve (default: src/). Ctrl-C, or the end of the caller, stops both servers.
+# root to serve (default: src/). Ctrl-C, the end of the caller, or the end of either server stops both.
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
 port=${PORT:-8080}
@@ -39,6 +39,6 @@ fastcgi-mono-server4 /applications=/:"$root"/ /socket=tcp:127.0.0.1:"$fastcgi_po
 mono_server=$!
 nginx -p "$state" -e "$state/error.log" -c "$state/nginx.conf" &
 web_server=$!
-trap 'kill $web_server $mono_server 2>/dev/null; wait; rm -rf "$state"' EXIT INT TERM
+trap 'kill $web_server $mono_server 2>/dev/null || true; wait; rm -rf "$state"' EXIT INT TERM
 echo "Serving $root at http://127.0.0.1:$port/"
-wait
+wait -n

@@ -6,6 +6,12 @@ Public Class Site
     Private Shared Address As String
     Private Shared Server As Process
 
+    Private Shared ReadOnly Property Repository As String
+        Get
+            Return Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", ".."))
+        End Get
+    End Property
+
     Private Shared ReadOnly Property DataFile As String
         Get
             Return Path.Combine(Root, "App_Data", "VerificationPolicies.xml")
@@ -14,20 +20,16 @@ Public Class Site
 
     <OneTimeSetUp>
     Public Sub Start()
-        Dim repository As String = Path.GetFullPath(Path.Combine(TestContext.CurrentContext.TestDirectory, "..", ".."))
         Root = Path.Combine(Path.GetTempPath(), "site-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Root)
-        Process.Start("cp", $"-r ""{Path.Combine(repository, "src")}/."" ""{Root}""").WaitForExit()
+        Process.Start("cp", $"-r ""{Path.Combine(Repository, "src")}/."" ""{Root}""").WaitForExit()
         Dim listener As New Sockets.TcpListener(IPAddress.Loopback, 0)
         listener.Start()
         Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
         listener.Stop()
         Address = $"http://127.0.0.1:{port}/admin/passwordresetportal/verificationpolicies/edit.aspx"
 
-        Dim start As New ProcessStartInfo("bash", $"""{Path.Combine(repository, "start.sh")}""") With {.UseShellExecute = False}
-        start.EnvironmentVariables("PORT") = port.ToString()
-        start.EnvironmentVariables("WEB_ROOT") = Root
-        Server = Process.Start(start)
+        Server = StartServer(port)
         ' Ready once ASP.NET answers; nginx answers 502 while the Mono server starts.
         Dim deadline As Date = Date.Now.AddMinutes(3)
         Do While Status(Address) = 0 OrElse Status(Address) = 502
@@ -35,6 +37,14 @@ Public Class Site
             Threading.Thread.Sleep(500)
         Loop
     End Sub
+
+    ' start.sh, serving the temporary web root on this port.
+    Public Shared Function StartServer(port As Integer) As Process
+        Dim start As New ProcessStartInfo("bash", $"""{Path.Combine(Repository, "start.sh")}""") With {.UseShellExecute = False}
+        start.EnvironmentVariables("PORT") = port.ToString()
+        start.EnvironmentVariables("WEB_ROOT") = Root
+        Return Process.Start(start)
+    End Function
 
     <OneTimeTearDown>
     Public Sub [Stop]()

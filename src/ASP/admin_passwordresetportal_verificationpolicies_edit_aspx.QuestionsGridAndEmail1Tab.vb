@@ -4,7 +4,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control99() As Telerik.Web.UI.GridTemplateColumn
-            Dim result As Telerik.Web.UI.GridTemplateColumn
             Dim column As New Telerik.Web.UI.GridTemplateColumn()
             column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control100), Nothing)
             column.UniqueName = "ActionsColumn"
@@ -12,34 +11,26 @@ Namespace ASP
             column.AllowFiltering = False
             column.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Center
             column.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
-            Dim headerStyle As System.Web.UI.WebControls.TableItemStyle = column.HeaderStyle
-            Dim width As New System.Web.UI.WebControls.Unit(60.0, System.Web.UI.WebControls.UnitType.Pixel)
-            headerStyle.Width = width
-            Dim itemStyle As System.Web.UI.WebControls.TableItemStyle = column.ItemStyle
-            width = New System.Web.UI.WebControls.Unit(60.0, System.Web.UI.WebControls.UnitType.Pixel)
-            itemStyle.Width = width
-            result = column
-            Return result
+            column.HeaderStyle.Width = New System.Web.UI.WebControls.Unit(60.0, System.Web.UI.WebControls.UnitType.Pixel)
+            column.ItemStyle.Width = New System.Web.UI.WebControls.Unit(60.0, System.Web.UI.WebControls.UnitType.Pixel)
+            Return column
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control110() As System.Web.UI.DataBoundLiteralControl
-            Dim result As System.Web.UI.DataBoundLiteralControl
             Dim literal As New System.Web.UI.DataBoundLiteralControl(2, 1)
             literal.TemplateControl = Me
             literal.SetStaticString(0, vbCrLf & "                                                        ")
             literal.SetStaticString(1, vbCrLf & "                                                ")
             AddHandler literal.DataBinding, AddressOf __DataBind__control110
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 26158
             traceData(3) = 103
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         Public Sub __DataBind__control110(sender As Object, e As EventArgs)
@@ -58,7 +49,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control108() As Telerik.Web.UI.GridTemplateColumn
-            Dim result As Telerik.Web.UI.GridTemplateColumn
             Dim column As New Telerik.Web.UI.GridTemplateColumn()
             column.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control109), Nothing)
             column.UniqueName = "Question"
@@ -68,8 +58,7 @@ Namespace ASP
             column.HeaderStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
             column.ItemStyle.HorizontalAlign = System.Web.UI.WebControls.HorizontalAlign.Left
             column.ItemStyle.Wrap = False
-            result = column
-            Return result
+            Return column
         End Function
 
         <DebuggerNonUserCode()>
@@ -84,14 +73,8 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control93(__ctrl As Telerik.Web.UI.GridTableView)
-            Dim tableView As Telerik.Web.UI.GridTableView = __ctrl
-            Dim keyNames(0) As String
-            keyNames(0) = "QuestionID"
-            tableView.DataKeyNames = keyNames
-            Dim clientTableView As Telerik.Web.UI.GridTableView = __ctrl
-            keyNames = New String(0) {}
-            keyNames(0) = "QuestionID"
-            clientTableView.ClientDataKeyNames = keyNames
+            __ctrl.DataKeyNames = New String() {"QuestionID"}
+            __ctrl.ClientDataKeyNames = New String() {"QuestionID"}
             __ctrl.AllowFilteringByColumn = False
             __ctrl.PagerStyle.Mode = Telerik.Web.UI.GridPagerMode.NextPrevAndNumeric
             __BuildControl__control94(__ctrl.Columns)
@@ -129,7 +112,6 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlRadGrid1() As Telerik.Web.UI.RadGrid
-            Dim result As Telerik.Web.UI.RadGrid
             Dim grid As New Telerik.Web.UI.RadGrid()
             RadGrid1 = grid
             grid.ApplyStyleSheetSkin(Me)
@@ -140,60 +122,49 @@ Namespace ASP
             grid.AutoGenerateColumns = False
             grid.ShowStatusBar = True
             grid.EnableLinqExpressions = False
-            Dim sizedGrid As Telerik.Web.UI.RadGrid = grid
-            Dim width As New System.Web.UI.WebControls.Unit(820.0, System.Web.UI.WebControls.UnitType.Pixel)
-            sizedGrid.Width = width
+            grid.Width = New System.Web.UI.WebControls.Unit(820.0, System.Web.UI.WebControls.UnitType.Pixel)
             __BuildControl__control93(grid.MasterTableView)
             __BuildControl__control111(grid.GroupingSettings)
             __BuildControl__control112(grid.ClientSettings)
             __BuildControl__control114(grid.FilterMenu)
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = grid
             traceData(1) = Nothing
             traceData(2) = 23059
             traceData(3) = 4154
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = grid
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return grid
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control116() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl("  " & vbCrLf & "                                    <br />" & vbCrLf & "                                    ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 27213
             traceData(3) = 84
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control117() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl("Add new Question")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 27394
             traceData(3) = 16
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlAddQuestionButton() As System.Web.UI.WebControls.LinkButton
-            Dim result As System.Web.UI.WebControls.LinkButton
             Dim button As New System.Web.UI.WebControls.LinkButton()
             AddQuestionButton = button
             button.ApplyStyleSheetSkin(Me)
@@ -203,37 +174,31 @@ Namespace ASP
             Dim literal As System.Web.UI.LiteralControl = __BuildControl__control117()
             Dim parser As System.Web.UI.IParserAccessor = button
             parser.AddParsedSubObject(literal)
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = button
             traceData(1) = Nothing
             traceData(2) = 27297
             traceData(3) = 130
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = button
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return button
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control118() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                                </div>" & vbCrLf & "                            </fieldset>" & vbCrLf & "                                                            " & vbCrLf & "                        ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 27427
             traceData(3) = 171
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlQuestionsAnswersDiv() As System.Web.UI.HtmlControls.HtmlGenericControl
-            Dim result As System.Web.UI.HtmlControls.HtmlGenericControl
             Dim div As New System.Web.UI.HtmlControls.HtmlGenericControl("div")
             QuestionsAnswersDiv = div
             div.ID = "QuestionsAnswersDiv"
@@ -252,37 +217,31 @@ Namespace ASP
             parser.AddParsedSubObject(addButton)
             closingLiteral = __BuildControl__control118()
             parser.AddParsedSubObject(closingLiteral)
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = div
             traceData(1) = Nothing
             traceData(2) = 22410
             traceData(3) = 5194
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = div
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return div
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control119() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(" " & vbCrLf & "                    </div>" & vbCrLf & "                ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 27604
             traceData(3) = 47
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlRadPageView1() As Telerik.Web.UI.RadPageView
-            Dim result As Telerik.Web.UI.RadPageView
             Dim pageView As New Telerik.Web.UI.RadPageView()
             RadPageView1 = pageView
             pageView.ApplyStyleSheetSkin(Me)
@@ -348,37 +307,31 @@ Namespace ASP
             parser.AddParsedSubObject(questionsDiv)
             literal119 = __BuildControl__control119()
             parser.AddParsedSubObject(literal119)
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = pageView
             traceData(1) = Nothing
             traceData(2) = 4792
             traceData(3) = 22881
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = pageView
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return pageView
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control120() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                <!-- End of Verification Method"" Tab -->" & vbCrLf & vbCrLf & "                <!-- Beginning of Enrollment Email 1 Tab -->" & vbCrLf & "                ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 27673
             traceData(3) = 140
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control121() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf &
                 "                    <div style=""padding: 15px;"">" & vbCrLf &
                 vbCrLf &
@@ -392,84 +345,70 @@ Namespace ASP
                 "                                                    <tr>" & vbCrLf &
                 "                                                        <td style=""height: 25px; width: 70px;"">" & vbCrLf &
                 "                                                            ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 27867
             traceData(3) = 666
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabel4() As System.Web.UI.WebControls.Label
-            Dim result As System.Web.UI.WebControls.Label
             Dim label As New System.Web.UI.WebControls.Label()
             Label4 = label
             label.ApplyStyleSheetSkin(Me)
             label.ID = "Label4"
             label.Text = "Subject :"
             label.Font.Bold = True
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = label
             traceData(1) = Nothing
             traceData(2) = 28533
             traceData(3) = 84
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = label
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control122() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl("<span class=""requiredField"">*</span>" & vbCrLf &
                 "                                                        </td>" & vbCrLf &
                 "                                                        <td style=""height: 25px;"">" & vbCrLf &
                 "                                                            ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 28617
             traceData(3) = 245
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlEnrollmentSubject1() As System.Web.UI.WebControls.TextBox
-            Dim result As System.Web.UI.WebControls.TextBox
             Dim textBox As New System.Web.UI.WebControls.TextBox()
             EnrollmentSubject1 = textBox
             textBox.ApplyStyleSheetSkin(Me)
             textBox.ID = "EnrollmentSubject1"
-            Dim sizedTextBox As System.Web.UI.WebControls.TextBox = textBox
-            Dim width As New System.Web.UI.WebControls.Unit(775.0, System.Web.UI.WebControls.UnitType.Pixel)
-            sizedTextBox.Width = width
+            textBox.Width = New System.Web.UI.WebControls.Unit(775.0, System.Web.UI.WebControls.UnitType.Pixel)
             textBox.MaxLength = 100
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = textBox
             traceData(1) = Nothing
             traceData(2) = 28862
             traceData(3) = 96
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = textBox
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return textBox
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control123() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf &
                 "                                                        </td>" & vbCrLf &
                 "                                                    </tr>" & vbCrLf &
@@ -484,25 +423,21 @@ Namespace ASP
                 "                        </table>" & vbCrLf &
                 "                        " & vbCrLf &
                 "                        ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 28958
             traceData(3) = 606
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control125() As Telerik.Web.UI.EditorCssFile
-            Dim result As Telerik.Web.UI.EditorCssFile
             Dim cssFile As New Telerik.Web.UI.EditorCssFile()
             cssFile.Value = "~/App_Themes/EditorContentArea.css"
-            result = cssFile
-            Return result
+            Return cssFile
         End Function
 
         <DebuggerNonUserCode()>
@@ -513,18 +448,13 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlEnrollmentEmail1() As Telerik.Web.UI.RadEditor
-            Dim result As Telerik.Web.UI.RadEditor
             Dim editor As New Telerik.Web.UI.RadEditor()
             EnrollmentEmail1 = editor
             editor.ApplyStyleSheetSkin(Me)
             editor.ID = "EnrollmentEmail1"
             editor.Skin = "Metro"
-            Dim widthEditor As Telerik.Web.UI.RadEditor = editor
-            Dim size As New System.Web.UI.WebControls.Unit(845.0, System.Web.UI.WebControls.UnitType.Pixel)
-            widthEditor.Width = size
-            Dim heightEditor As Telerik.Web.UI.RadEditor = editor
-            size = New System.Web.UI.WebControls.Unit(500.0, System.Web.UI.WebControls.UnitType.Pixel)
-            heightEditor.Height = size
+            editor.Width = New System.Web.UI.WebControls.Unit(845.0, System.Web.UI.WebControls.UnitType.Pixel)
+            editor.Height = New System.Web.UI.WebControls.Unit(500.0, System.Web.UI.WebControls.UnitType.Pixel)
             editor.ToolbarMode = CType(16, Telerik.Web.UI.EditorToolbarMode)
             editor.NewLineMode = CType(1, Telerik.Web.UI.EditorNewLineModes)
             editor.ToolsFile = "~/App_Data/RadEditorToolbar_SS.xml"
@@ -533,37 +463,31 @@ Namespace ASP
             editor.EditModes = Telerik.Web.UI.EditModes.Design Or Telerik.Web.UI.EditModes.Preview
             editor.ContentFilters = CType(98947, Telerik.Web.UI.EditorFilters)
             __BuildControl__control124(editor.CssFiles)
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = editor
             traceData(1) = Nothing
             traceData(2) = 29564
             traceData(3) = 701
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = editor
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return editor
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control126() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 30265
             traceData(3) = 46
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlRadPageView2() As Telerik.Web.UI.RadPageView
-            Dim result As Telerik.Web.UI.RadPageView
             Dim pageView As New Telerik.Web.UI.RadPageView()
             RadPageView2 = pageView
             pageView.ApplyStyleSheetSkin(Me)
@@ -589,37 +513,31 @@ Namespace ASP
             parser.AddParsedSubObject(emailEditor)
             closingLiteral = __BuildControl__control126()
             parser.AddParsedSubObject(closingLiteral)
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = pageView
             traceData(1) = Nothing
             traceData(2) = 27813
             traceData(3) = 2520
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = pageView
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return pageView
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control127() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf & "                <!-- End of Enrollment Email 1 Tab -->" & vbCrLf & vbCrLf & "                <!-- Beginning of Enrollment Email 2 Tab -->" & vbCrLf & "                ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 30333
             traceData(3) = 138
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control128() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl(vbCrLf &
                 "                    <div style=""padding: 15px;"">" & vbCrLf &
                 "                        <table cellpadding=""0"" cellspacing=""0"" style=""padding-bottom: 10px;"">" & vbCrLf &
@@ -632,56 +550,48 @@ Namespace ASP
                 "                                                    <tr>" & vbCrLf &
                 "                                                        <td style=""height: 25px; width: 70px;"">" & vbCrLf &
                 "                                                            ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 30525
             traceData(3) = 664
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlLabel2() As System.Web.UI.WebControls.Label
-            Dim result As System.Web.UI.WebControls.Label
             Dim label As New System.Web.UI.WebControls.Label()
             Label2 = label
             label.ApplyStyleSheetSkin(Me)
             label.ID = "Label2"
             label.Text = "Subject :"
             label.Font.Bold = True
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = label
             traceData(1) = Nothing
             traceData(2) = 31189
             traceData(3) = 84
             traceData(4) = False
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = label
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return label
         End Function
 
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control129() As System.Web.UI.LiteralControl
-            Dim result As System.Web.UI.LiteralControl
             Dim literal As New System.Web.UI.LiteralControl("<span class=""requiredField"">*</span>" & vbCrLf &
                 "                                                        </td>" & vbCrLf &
                 "                                                        <td style=""height: 25px;"">" & vbCrLf &
                 "                                                            ")
-            Dim thisPage As admin_passwordresetportal_verificationpolicies_edit_aspx = Me
             Dim traceData(4) As Object
             traceData(0) = literal
             traceData(1) = Nothing
             traceData(2) = 31273
             traceData(3) = 245
             traceData(4) = True
-            thisPage.__PageInspector_SetTraceData(traceData)
-            result = literal
-            Return result
+            Me.__PageInspector_SetTraceData(traceData)
+            Return literal
         End Function
 
     End Class

@@ -110,8 +110,8 @@ Partial Public Class admin_passwordresetportal_verificationpolicies_edit_aspx
         __ctrl.ToolsFile = "~/App_Data/RadEditorToolbar_SS.xml"
         __ctrl.OnClientCommandExecuting = "OnClientCommandExecuting"
         __ctrl.StripFormattingOptions = CType(8, Global.Telerik.Web.UI.EditorStripFormattingOptions)
-        __ctrl.EditModes = CType(Global.System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditModes), 5), Global.Telerik.Web.UI.EditModes)
-        __ctrl.ContentFilters = CType(Global.System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditorFilters), 98947), Global.Telerik.Web.UI.EditorFilters)
+        __ctrl.EditModes = Global.Telerik.Web.UI.EditModes.Design Or Global.Telerik.Web.UI.EditModes.Preview
+        __ctrl.ContentFilters = CType(98947, Global.Telerik.Web.UI.EditorFilters)
         Me.__BuildControl__control131(__ctrl.CssFiles)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 32196, 705, False)
         Return __ctrl
@@ -384,8 +384,8 @@ Partial Public Class admin_passwordresetportal_verificationpolicies_edit_aspx
         __ctrl.ToolsFile = "~/App_Data/RadEditorToolbar_SS.xml"
         __ctrl.OnClientCommandExecuting = "OnClientCommandExecuting"
         __ctrl.StripFormattingOptions = CType(8, Global.Telerik.Web.UI.EditorStripFormattingOptions)
-        __ctrl.EditModes = CType(Global.System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditModes), 5), Global.Telerik.Web.UI.EditModes)
-        __ctrl.ContentFilters = CType(Global.System.Enum.ToObject(GetType(Global.Telerik.Web.UI.EditorFilters), 98947), Global.Telerik.Web.UI.EditorFilters)
+        __ctrl.EditModes = Global.Telerik.Web.UI.EditModes.Design Or Global.Telerik.Web.UI.EditModes.Preview
+        __ctrl.ContentFilters = CType(98947, Global.Telerik.Web.UI.EditorFilters)
         Me.__BuildControl__control138(__ctrl.CssFiles)
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 34829, 701, False)
         Return __ctrl

@@ -150,7 +150,7 @@ Namespace ASP
             Me.RadCodeBlock1 = __ctrl
             __ctrl.ID = "RadCodeBlock1"
             Dim __literal As System.Web.UI.LiteralControl = Me.__BuildControl__control6()
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__literal)
             Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 670, 1514, False})
             Return __ctrl
@@ -166,7 +166,7 @@ Namespace ASP
             Dim __title As System.Web.UI.HtmlControls.HtmlTitle
             Dim __headLiteral As System.Web.UI.WebControls.Literal
             Dim __codeBlock As Telerik.Web.UI.RadCodeBlock
-            Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl, System.Web.UI.IParserAccessor)
+            Dim __parser As System.Web.UI.IParserAccessor = __ctrl
             __parser.AddParsedSubObject(__link)
             __literal = Me.__BuildControl__control4()
             __parser.AddParsedSubObject(__literal)

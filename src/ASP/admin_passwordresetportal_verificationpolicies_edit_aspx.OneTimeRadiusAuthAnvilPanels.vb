@@ -127,7 +127,7 @@ Namespace ASP
             Me.OneTimeDiv = __ctrl
             __ctrl.ID = "OneTimeDiv"
 
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl
             Dim __ctrl2 As Global.System.Web.UI.WebControls.TextBox
@@ -548,7 +548,7 @@ Namespace ASP
             Me.RadiusDIV = __ctrl
             __ctrl.ID = "RadiusDIV"
 
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl
             Dim __ctrl2 As Global.System.Web.UI.WebControls.TextBox
@@ -775,7 +775,7 @@ Namespace ASP
             Me.AuthAnvilDIV = __ctrl
             __ctrl.ID = "AuthAnvilDIV"
 
-            Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+            Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
             Dim __ctrl1 As Global.System.Web.UI.LiteralControl
             Dim __ctrl2 As Global.System.Web.UI.WebControls.TextBox

@@ -595,7 +595,6 @@ Partial Public Class admin_passwordresetportal_verificationpolicies_edit_aspx
     Private Sub __BuildControl__control62(ByVal __ctrl As Global.Telerik.Web.UI.RadComboBoxItemCollection)
         Dim item1 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control63()
         __ctrl.Add(item1)
-        Dim item10 As Global.Telerik.Web.UI.RadComboBoxItem
         Dim item2 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control64()
         __ctrl.Add(item2)
         Dim item3 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control65()
@@ -612,7 +611,7 @@ Partial Public Class admin_passwordresetportal_verificationpolicies_edit_aspx
         __ctrl.Add(item8)
         Dim item9 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control71()
         __ctrl.Add(item9)
-        item10 = __BuildControl__control72()
+        Dim item10 As Global.Telerik.Web.UI.RadComboBoxItem = __BuildControl__control72()
         __ctrl.Add(item10)
     End Sub
 

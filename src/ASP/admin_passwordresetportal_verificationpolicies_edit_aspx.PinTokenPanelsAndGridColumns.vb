@@ -145,8 +145,7 @@ Partial Public Class admin_passwordresetportal_verificationpolicies_edit_aspx
         combo.ApplyStyleSheetSkin(Me)
         combo.ID = "PinCodeLength"
         combo.Skin = "Metro"
-        Dim comboWidth As New System.Web.UI.WebControls.Unit(45.0R, System.Web.UI.WebControls.UnitType.Pixel)
-        combo.Width = comboWidth
+        combo.Width = New System.Web.UI.WebControls.Unit(45.0R, System.Web.UI.WebControls.UnitType.Pixel)
         __BuildControl__control76(combo.Items)
         Me.__PageInspector_SetTraceData(New Object() {combo, Nothing, 19169, 850, False})
         Return combo
@@ -322,9 +321,9 @@ Partial Public Class admin_passwordresetportal_verificationpolicies_edit_aspx
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control96(ByVal __ctrl As System.Web.UI.Control)
-        Dim questionLiteral As System.Web.UI.DataBoundLiteralControl = __BuildControl__control97()
+        Dim questionIdLiteral As System.Web.UI.DataBoundLiteralControl = __BuildControl__control97()
         Dim parser As System.Web.UI.IParserAccessor = __ctrl
-        parser.AddParsedSubObject(questionLiteral)
+        parser.AddParsedSubObject(questionIdLiteral)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -50,9 +50,8 @@ Namespace ASP
             Dim ctrl As New HtmlForm()
             Me.form1 = ctrl
             ctrl.ID = "form1"
-            Dim firstLiteral As LiteralControl = Me.__BuildControl__control8()
             Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(firstLiteral)
+            parser.AddParsedSubObject(Me.__BuildControl__control8())
             ' Children render in the order added. The script manager comes before the AJAX manager
             ' and the panel, because Telerik AJAX controls need a script manager earlier on the
             ' page.
@@ -82,9 +81,8 @@ Namespace ASP
             ' The culture is set before any control is built, so values formatted during
             ' construction use it.
             Me.InitializeCulture()
-            Dim firstLiteral As LiteralControl = Me.__BuildControl__control2()
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(firstLiteral)
+            parser.AddParsedSubObject(Me.__BuildControl__control2())
             parser.AddParsedSubObject(Me.__BuildControlHead1())
             parser.AddParsedSubObject(Me.__BuildControl__control7())
             parser.AddParsedSubObject(Me.__BuildControlform1())

@@ -1,4 +1,4 @@
-' Job 5: the Duo secret key shows and hides, and is kept.
+' The Duo secret key shows and hides, and is kept.
 Public Class DuoSecretKeyTests
 
     <Test>

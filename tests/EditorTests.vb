@@ -1,4 +1,4 @@
-' Job 8: each enrollment e-mail's editor offers the "Insert Variable" entries of its tools file to the page's
+' Each enrollment e-mail's editor offers the "Insert Variable" entries of its tools file to the page's
 ' OnClientCommandExecuting; an inserted variable is stored by Save like typed text (SaveTests).
 Public Class EditorTests
 

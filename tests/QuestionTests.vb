@@ -1,4 +1,4 @@
-' Jobs 6 and 7: the security questions of a policy, deleted through a row's menu and added.
+' The security questions of a policy, deleted through a row's menu and added.
 Public Class QuestionTests
 
     Private Shared Sub StoreThreeQuestions()

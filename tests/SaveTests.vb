@@ -1,4 +1,4 @@
-' Jobs 3 and 4: Save stores what every tab shows, when the three subjects are there; Cancel discards edits.
+' Save stores what every tab shows, when the three subjects are there; Cancel discards edits.
 Public Class SaveTests
 
     <Test>
